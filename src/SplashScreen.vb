@@ -6,7 +6,7 @@ Public Class SplashScreen
         If NetworkInterface.GetIsNetworkAvailable = True Then
             TextBoxchck.Text = "You Are Connected To The Net"
         ElseIf NetworkInterface.GetIsNetworkAvailable = False Then
-            TextBoxchck.Text = "You Are Discconected From The Net"
+            TextBoxchck.Text = "You Are Disconnected From The Net"
         End If
 
     End Sub

@@ -1,7 +1,7 @@
 Imports System.Net.NetworkInformation
 
 Public Class SplashScreen
-    Private Sub ss1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub SplashScreen_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' True when any network interface is up; actual internet reachability is never tested.
         If NetworkInterface.GetIsNetworkAvailable = True Then
             TextBoxchck.Text = "You Are Connected To The Net"
